@@ -1,0 +1,4 @@
+'keeps the program's open forms
+Module formTracker
+    Public frmhome As home
+End Module

@@ -1,0 +1,4 @@
+'the game's home (menu) screen
+Public Class home
+
+End Class
