@@ -1,0 +1,4 @@
+CREATE TABLE hi_scores (
+    player_name TEXT,
+    game_score INTEGER
+);
