@@ -5,9 +5,8 @@ Public Class hi_scores
     'declare variables'
     Dim loopcounter As Integer = 1
     ''' <summary>
-    ''' These counters start at 1 only when the form is created, and getScores never resets them.
-    ''' The slots are therefore filled once per form instance; a second call starts from the values
-    ''' the first call left.
+    ''' getScores sets these counters back to 1 at the start of each call, so every call fills the
+    ''' slots from slot one.
     ''' </summary>
     Dim parentloopcounter As Integer = 1
     Dim player1 As String
@@ -67,6 +66,8 @@ Public Class hi_scores
         Dim dr As SqlCeDataReader
         Dim dc As SqlCeCommand
         connetionString = "Data Source=\My Documents\chainreact_dbase.sdf"
+        loopcounter = 1
+        parentloopcounter = 1
         cnn = New SqlCeConnection(connetionString)
         cnn.Open()
         ' DISTINCT removes only rows equal in both name and score, so one player can fill several
