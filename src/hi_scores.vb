@@ -61,14 +61,14 @@ Public Class hi_scores
     'Method that retrieves the top ten scores
     Public Sub getScores()
         'open database connection
-        Dim connetionString As String
+        Dim connectionString As String
         Dim cnn As SqlCeConnection
         Dim dr As SqlCeDataReader
         Dim dc As SqlCeCommand
-        connetionString = "Data Source=\My Documents\chainreact_dbase.sdf"
+        connectionString = "Data Source=\My Documents\chainreact_dbase.sdf"
         loopcounter = 1
         parentloopcounter = 1
-        cnn = New SqlCeConnection(connetionString)
+        cnn = New SqlCeConnection(connectionString)
         cnn.Open()
         ' DISTINCT removes only rows equal in both name and score, so one player can fill several
         ' slots with different scores. Ascending order puts the lowest score in slot one.
